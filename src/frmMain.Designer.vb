@@ -8,38 +8,38 @@ Partial Class frmMain
         Private Sub InitializeComponent()
             Me.components = New System.ComponentModel.Container
             Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
-            Me.lblNameForJumpList = New System.Windows.Forms.Label
-            Me.txbxNameforJumpList = New System.Windows.Forms.TextBox
-            Me.GroupBox2 = New System.Windows.Forms.GroupBox
-            Me.btnFileOpen = New System.Windows.Forms.Button
-            Me.btnTestCodeshortlinkfileopen = New System.Windows.Forms.Button
-            Me.txbxCustomShortcutToAdd = New System.Windows.Forms.TextBox
-            Me.txbxCustomShortcutDestination = New System.Windows.Forms.TextBox
-            Me.Label3 = New System.Windows.Forms.Label
+            Me.Label1 = New System.Windows.Forms.Label
+            Me.txbTitle = New System.Windows.Forms.TextBox
+            Me.GBEdit = New System.Windows.Forms.GroupBox
+            Me.btnEditFindPath = New System.Windows.Forms.Button
+            Me.btnChangeIcon = New System.Windows.Forms.Button
+            Me.txbParameter = New System.Windows.Forms.TextBox
+            Me.txbPath = New System.Windows.Forms.TextBox
+            Me.Label2 = New System.Windows.Forms.Label
             Me.Label5 = New System.Windows.Forms.Label
             Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
             Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
             Me.styleManager1 = New DevComponents.DotNetBar.StyleManager(Me.components)
-            Me.spnrIconIndex = New System.Windows.Forms.NumericUpDown
-            Me.sbShortcutCreator = New DevComponents.DotNetBar.Bar
-            Me.lblMsgShortcutCreator = New DevComponents.DotNetBar.LabelItem
-            Me.labelItem3 = New DevComponents.DotNetBar.LabelItem
-            Me.labelItem2 = New DevComponents.DotNetBar.LabelItem
+            Me.nudTotalAllowNumber = New System.Windows.Forms.NumericUpDown
+            Me.BarStatus = New DevComponents.DotNetBar.Bar
+            Me.lbiJumpListName = New DevComponents.DotNetBar.LabelItem
+            Me.LIItemNum = New DevComponents.DotNetBar.LabelItem
+            Me.LIAllowableNum = New DevComponents.DotNetBar.LabelItem
             Me.labelItem4 = New DevComponents.DotNetBar.LabelItem
-            Me.spinnerColumn = New DevComponents.DotNetBar.ControlContainerItem
-            Me.labelItem7 = New DevComponents.DotNetBar.ButtonItem
-            Me.grpbxSeparator = New System.Windows.Forms.Panel
-            Me.lblShortcutToDestination = New DevComponents.DotNetBar.ButtonItem
-            Me.lblIconFile = New DevComponents.DotNetBar.ButtonItem
-            Me.labelItem9 = New DevComponents.DotNetBar.ButtonItem
-            Me.labelItem10 = New DevComponents.DotNetBar.ButtonItem
-            Me.labelItem8 = New DevComponents.DotNetBar.ButtonItem
-            Me.labelItem12 = New DevComponents.DotNetBar.ButtonItem
-            Me.labelItem11 = New DevComponents.DotNetBar.ButtonItem
-            Me.labelItem14 = New DevComponents.DotNetBar.ButtonItem
-            Me.lblIconIndex = New DevComponents.DotNetBar.ButtonItem
-            Me.labelItem13 = New DevComponents.DotNetBar.ButtonItem
-            Me.spinnerColumn2 = New DevComponents.DotNetBar.ControlContainerItem
+            Me.ControlContainerItem1 = New DevComponents.DotNetBar.ControlContainerItem
+            Me.BISave = New DevComponents.DotNetBar.ButtonItem
+            Me.PanEdit = New System.Windows.Forms.Panel
+            Me.ButtonItem8 = New DevComponents.DotNetBar.ButtonItem
+            Me.ButtonItem9 = New DevComponents.DotNetBar.ButtonItem
+            Me.ButtonItem10 = New DevComponents.DotNetBar.ButtonItem
+            Me.ButtonItem11 = New DevComponents.DotNetBar.ButtonItem
+            Me.ButtonItem12 = New DevComponents.DotNetBar.ButtonItem
+            Me.ButtonItem4 = New DevComponents.DotNetBar.ButtonItem
+            Me.ButtonItem3 = New DevComponents.DotNetBar.ButtonItem
+            Me.ButtonItem2 = New DevComponents.DotNetBar.ButtonItem
+            Me.ButtonItem5 = New DevComponents.DotNetBar.ButtonItem
+            Me.ButtonItem6 = New DevComponents.DotNetBar.ButtonItem
+            Me.ControlContainerItem3 = New DevComponents.DotNetBar.ControlContainerItem
             Me.dotNetBarManager1 = New DevComponents.DotNetBar.DotNetBarManager(Me.components)
             Me.dockSite4 = New DevComponents.DotNetBar.DockSite
             Me.dockSite2 = New DevComponents.DotNetBar.DockSite
@@ -50,139 +50,138 @@ Partial Class frmMain
             Me.dockSite6 = New DevComponents.DotNetBar.DockSite
             Me.dockSite5 = New DevComponents.DotNetBar.DockSite
             Me.bar1 = New DevComponents.DotNetBar.Bar
-            Me.picHead = New System.Windows.Forms.PictureBox
-            Me.cmbBxChooseIcon = New DevComponents.DotNetBar.ComboBoxItem
-            Me.buttonItemBrowseIcon = New DevComponents.DotNetBar.ButtonItem
-            Me.labelItem1 = New DevComponents.DotNetBar.ButtonItem
-            Me.labelItem5 = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItem4 = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemIECersteller = New DevComponents.DotNetBar.ButtonItem
+            Me.picHelp = New System.Windows.Forms.PictureBox
+            Me.cbiAllJumpList = New DevComponents.DotNetBar.ComboBoxItem
+            Me.btiCreateAnotherJumpList = New DevComponents.DotNetBar.ButtonItem
+            Me.btiDeleteJumpList = New DevComponents.DotNetBar.ButtonItem
+            Me.btiBackup = New DevComponents.DotNetBar.ButtonItem
+            Me.btiRestore = New DevComponents.DotNetBar.ButtonItem
+            Me.btiExit = New DevComponents.DotNetBar.ButtonItem
             Me.ElementStyle1 = New DevComponents.DotNetBar.ElementStyle
             Me.Panel1 = New System.Windows.Forms.Panel
-            Me.itemPanel1 = New DevComponents.DotNetBar.ItemPanel
-            Me.buttonItemVlcPlayerFiles = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemVlcPlayer = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemMPlayerClassic = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemOpenFile = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemOpenProgramm = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemWindowsFolder = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemExecuteCommand = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemOpenFolder = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemRunPrg = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemOpenFileWithStartProg = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemOpenFolderWithDefaultProg = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemOpenApplications = New DevComponents.DotNetBar.ButtonItem
-            Me.buttonItemIntegrateMCL = New DevComponents.DotNetBar.ButtonItem
-            Me.Tree = New DevComponents.AdvTree.AdvTree
-            Me.colTitle = New DevComponents.AdvTree.ColumnHeader
-            Me.colInfo = New DevComponents.AdvTree.ColumnHeader
-            Me.colIconFile = New DevComponents.AdvTree.ColumnHeader
-            Me.colDestination = New DevComponents.AdvTree.ColumnHeader
-            Me.colIconIndex = New DevComponents.AdvTree.ColumnHeader
+            Me.itpCommand = New DevComponents.DotNetBar.ItemPanel
+            Me.biAddGroup = New DevComponents.DotNetBar.ButtonItem
+            Me.biAddFile = New DevComponents.DotNetBar.ButtonItem
+            Me.biAddFolder = New DevComponents.DotNetBar.ButtonItem
+            Me.biAddURL = New DevComponents.DotNetBar.ButtonItem
+            Me.biAddStartMenu = New DevComponents.DotNetBar.ButtonItem
+            Me.biAddSysFolder = New DevComponents.DotNetBar.ButtonItem
+            Me.biAddSystemCommand = New DevComponents.DotNetBar.ButtonItem
+            Me.biAddLibraryFolder = New DevComponents.DotNetBar.ButtonItem
+            Me.biAddCommonCommand = New DevComponents.DotNetBar.ButtonItem
+            Me.biUp = New DevComponents.DotNetBar.ButtonItem
+            Me.biDown = New DevComponents.DotNetBar.ButtonItem
+            Me.biRemove = New DevComponents.DotNetBar.ButtonItem
+            Me.biRemoveAll = New DevComponents.DotNetBar.ButtonItem
+            Me.AdvTree1 = New DevComponents.AdvTree.AdvTree
+            Me.CHTitle = New DevComponents.AdvTree.ColumnHeader
+            Me.CHPath = New DevComponents.AdvTree.ColumnHeader
+            Me.CHParameter = New DevComponents.AdvTree.ColumnHeader
+            Me.CHIconLocation = New DevComponents.AdvTree.ColumnHeader
+            Me.CHIconIndex = New DevComponents.AdvTree.ColumnHeader
             Me.nodeConnector1 = New DevComponents.AdvTree.NodeConnector
             Me.elementStyle2 = New DevComponents.DotNetBar.ElementStyle
-            Me.colShortcut = New DevComponents.AdvTree.ColumnHeader
-            Me.baloonTipOutdatedWordin0301 = New DevComponents.DotNetBar.BalloonTip
-            Me.GroupBox2.SuspendLayout()
-            CType(Me.spnrIconIndex, System.ComponentModel.ISupportInitialize).BeginInit()
-            CType(Me.sbShortcutCreator, System.ComponentModel.ISupportInitialize).BeginInit()
-            Me.sbShortcutCreator.SuspendLayout()
-            Me.grpbxSeparator.SuspendLayout()
+            Me.ColumnHeader2 = New DevComponents.AdvTree.ColumnHeader
+            Me.BalloonTip1 = New DevComponents.DotNetBar.BalloonTip
+            Me.GBEdit.SuspendLayout()
+            CType(Me.nudTotalAllowNumber, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.BarStatus, System.ComponentModel.ISupportInitialize).BeginInit()
+            Me.BarStatus.SuspendLayout()
+            Me.PanEdit.SuspendLayout()
             CType(Me.bar1, System.ComponentModel.ISupportInitialize).BeginInit()
             Me.bar1.SuspendLayout()
-            CType(Me.picHead, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.picHelp, System.ComponentModel.ISupportInitialize).BeginInit()
             Me.Panel1.SuspendLayout()
-            CType(Me.Tree, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.AdvTree1, System.ComponentModel.ISupportInitialize).BeginInit()
             Me.SuspendLayout()
             '
-            'lblNameForJumpList
+            'Label1
             '
-            Me.lblNameForJumpList.AutoSize = True
-            Me.lblNameForJumpList.Location = New System.Drawing.Point(21, 20)
-            Me.lblNameForJumpList.Name = "lblNameForJumpList"
-            Me.lblNameForJumpList.Size = New System.Drawing.Size(32, 17)
-            Me.lblNameForJumpList.TabIndex = 35
-            Me.lblNameForJumpList.Text = "Title:"
+            Me.Label1.AutoSize = True
+            Me.Label1.Location = New System.Drawing.Point(21, 20)
+            Me.Label1.Name = "Label1"
+            Me.Label1.Size = New System.Drawing.Size(32, 17)
+            Me.Label1.TabIndex = 35
+            Me.Label1.Text = "Title:"
             '
-            'txbxNameforJumpList
+            'txbTitle
             '
-            Me.txbxNameforJumpList.Location = New System.Drawing.Point(65, 18)
-            Me.txbxNameforJumpList.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-            Me.txbxNameforJumpList.Name = "txbxNameforJumpList"
-            Me.txbxNameforJumpList.Size = New System.Drawing.Size(190, 24)
-            Me.txbxNameforJumpList.TabIndex = 36
+            Me.txbTitle.Location = New System.Drawing.Point(65, 18)
+            Me.txbTitle.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+            Me.txbTitle.Name = "txbTitle"
+            Me.txbTitle.Size = New System.Drawing.Size(190, 24)
+            Me.txbTitle.TabIndex = 36
             '
-            'GroupBox2
+            'GBEdit
             '
-            Me.GroupBox2.Controls.Add(Me.btnFileOpen)
-            Me.GroupBox2.Controls.Add(Me.btnTestCodeshortlinkfileopen)
-            Me.GroupBox2.Controls.Add(Me.txbxCustomShortcutToAdd)
-            Me.GroupBox2.Controls.Add(Me.txbxCustomShortcutDestination)
-            Me.GroupBox2.Controls.Add(Me.txbxNameforJumpList)
-            Me.GroupBox2.Controls.Add(Me.Label3)
-            Me.GroupBox2.Controls.Add(Me.Label5)
-            Me.GroupBox2.Controls.Add(Me.lblNameForJumpList)
-            Me.GroupBox2.Dock = System.Windows.Forms.DockStyle.Fill
-            Me.GroupBox2.Location = New System.Drawing.Point(0, 0)
-            Me.GroupBox2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-            Me.GroupBox2.Name = "GroupBox2"
-            Me.GroupBox2.Padding = New System.Windows.Forms.Padding(3, 4, 3, 4)
-            Me.GroupBox2.Size = New System.Drawing.Size(769, 78)
-            Me.GroupBox2.TabIndex = 37
-            Me.GroupBox2.TabStop = False
-            Me.GroupBox2.Text = "Add custom shortcut - copy and paste path of file / foldet with CTRL+V and enter " & _
-                "below"
+            Me.GBEdit.Controls.Add(Me.btnEditFindPath)
+            Me.GBEdit.Controls.Add(Me.btnChangeIcon)
+            Me.GBEdit.Controls.Add(Me.txbParameter)
+            Me.GBEdit.Controls.Add(Me.txbPath)
+            Me.GBEdit.Controls.Add(Me.txbTitle)
+            Me.GBEdit.Controls.Add(Me.Label2)
+            Me.GBEdit.Controls.Add(Me.Label5)
+            Me.GBEdit.Controls.Add(Me.Label1)
+            Me.GBEdit.Dock = System.Windows.Forms.DockStyle.Fill
+            Me.GBEdit.Location = New System.Drawing.Point(0, 0)
+            Me.GBEdit.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+            Me.GBEdit.Name = "GBEdit"
+            Me.GBEdit.Padding = New System.Windows.Forms.Padding(3, 4, 3, 4)
+            Me.GBEdit.Size = New System.Drawing.Size(769, 78)
+            Me.GBEdit.TabIndex = 37
+            Me.GBEdit.TabStop = False
+            Me.GBEdit.Text = "Selected item"
             '
-            'btnFileOpen
+            'btnEditFindPath
             '
-            Me.btnFileOpen.Location = New System.Drawing.Point(568, 44)
-            Me.btnFileOpen.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-            Me.btnFileOpen.Name = "btnFileOpen"
-            Me.btnFileOpen.Size = New System.Drawing.Size(41, 26)
-            Me.btnFileOpen.TabIndex = 47
-            Me.btnFileOpen.Text = "Open..."
-            Me.btnFileOpen.TextAlign = System.Drawing.ContentAlignment.TopCenter
-            Me.btnFileOpen.UseVisualStyleBackColor = True
+            Me.btnEditFindPath.Location = New System.Drawing.Point(568, 44)
+            Me.btnEditFindPath.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+            Me.btnEditFindPath.Name = "btnEditFindPath"
+            Me.btnEditFindPath.Size = New System.Drawing.Size(41, 26)
+            Me.btnEditFindPath.TabIndex = 47
+            Me.btnEditFindPath.Text = "Open..."
+            Me.btnEditFindPath.TextAlign = System.Drawing.ContentAlignment.TopCenter
+            Me.btnEditFindPath.UseVisualStyleBackColor = True
             '
-            'btnTestCodeshortlinkfileopen
+            'btnChangeIcon
             '
-            Me.btnTestCodeshortlinkfileopen.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.btnTestCodeshortlinkfileopen.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-            Me.btnTestCodeshortlinkfileopen.Location = New System.Drawing.Point(652, 16)
-            Me.btnTestCodeshortlinkfileopen.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-            Me.btnTestCodeshortlinkfileopen.Name = "btnTestCodeshortlinkfileopen"
-            Me.btnTestCodeshortlinkfileopen.Size = New System.Drawing.Size(97, 51)
-            Me.btnTestCodeshortlinkfileopen.TabIndex = 46
-            Me.btnTestCodeshortlinkfileopen.Text = "Add custom shortcut to JumpList"
-            Me.btnTestCodeshortlinkfileopen.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-            Me.btnTestCodeshortlinkfileopen.UseVisualStyleBackColor = True
+            Me.btnChangeIcon.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.btnChangeIcon.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+            Me.btnChangeIcon.Location = New System.Drawing.Point(652, 16)
+            Me.btnChangeIcon.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+            Me.btnChangeIcon.Name = "btnChangeIcon"
+            Me.btnChangeIcon.Size = New System.Drawing.Size(97, 51)
+            Me.btnChangeIcon.TabIndex = 46
+            Me.btnChangeIcon.Text = "Change Icon"
+            Me.btnChangeIcon.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+            Me.btnChangeIcon.UseVisualStyleBackColor = True
             '
-            'txbxCustomShortcutToAdd
+            'txbParameter
             '
-            Me.txbxCustomShortcutToAdd.Location = New System.Drawing.Point(373, 18)
-            Me.txbxCustomShortcutToAdd.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-            Me.txbxCustomShortcutToAdd.Name = "txbxCustomShortcutToAdd"
-            Me.txbxCustomShortcutToAdd.Size = New System.Drawing.Size(190, 24)
-            Me.txbxCustomShortcutToAdd.TabIndex = 44
+            Me.txbParameter.Location = New System.Drawing.Point(373, 18)
+            Me.txbParameter.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+            Me.txbParameter.Name = "txbParameter"
+            Me.txbParameter.Size = New System.Drawing.Size(190, 24)
+            Me.txbParameter.TabIndex = 44
             '
-            'txbxCustomShortcutDestination
+            'txbPath
             '
-            Me.txbxCustomShortcutDestination.BackColor = System.Drawing.SystemColors.Window
-            Me.txbxCustomShortcutDestination.Location = New System.Drawing.Point(65, 45)
-            Me.txbxCustomShortcutDestination.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-            Me.txbxCustomShortcutDestination.Name = "txbxCustomShortcutDestination"
-            Me.txbxCustomShortcutDestination.ReadOnly = True
-            Me.txbxCustomShortcutDestination.Size = New System.Drawing.Size(498, 24)
-            Me.txbxCustomShortcutDestination.TabIndex = 38
+            Me.txbPath.BackColor = System.Drawing.SystemColors.Window
+            Me.txbPath.Location = New System.Drawing.Point(65, 45)
+            Me.txbPath.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+            Me.txbPath.Name = "txbPath"
+            Me.txbPath.ReadOnly = True
+            Me.txbPath.Size = New System.Drawing.Size(498, 24)
+            Me.txbPath.TabIndex = 38
             '
-            'Label3
+            'Label2
             '
-            Me.Label3.AutoSize = True
-            Me.Label3.Location = New System.Drawing.Point(295, 19)
-            Me.Label3.Name = "Label3"
-            Me.Label3.Size = New System.Drawing.Size(68, 17)
-            Me.Label3.TabIndex = 43
-            Me.Label3.Text = "Shortcut to"
+            Me.Label2.AutoSize = True
+            Me.Label2.Location = New System.Drawing.Point(295, 19)
+            Me.Label2.Name = "Label2"
+            Me.Label2.Size = New System.Drawing.Size(68, 17)
+            Me.Label2.TabIndex = 43
+            Me.Label2.Text = "Parameter:"
             '
             'Label5
             '
@@ -201,140 +200,138 @@ Partial Class frmMain
             '
             Me.styleManager1.ManagerStyle = DevComponents.DotNetBar.eStyle.Office2007Blue
             '
-            'spnrIconIndex
+            'nudTotalAllowNumber
             '
-            Me.spnrIconIndex.Location = New System.Drawing.Point(510, 2)
-            Me.spnrIconIndex.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
-            Me.spnrIconIndex.Name = "spnrIconIndex"
-            Me.spnrIconIndex.Size = New System.Drawing.Size(47, 24)
-            Me.spnrIconIndex.TabIndex = 64
-            Me.spnrIconIndex.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+            Me.nudTotalAllowNumber.Location = New System.Drawing.Point(510, 2)
+            Me.nudTotalAllowNumber.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
+            Me.nudTotalAllowNumber.Name = "nudTotalAllowNumber"
+            Me.nudTotalAllowNumber.Size = New System.Drawing.Size(47, 24)
+            Me.nudTotalAllowNumber.TabIndex = 64
+            Me.nudTotalAllowNumber.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
             '
-            'sbShortcutCreator
+            'BarStatus
             '
-            Me.sbShortcutCreator.BarType = DevComponents.DotNetBar.eBarType.StatusBar
-            Me.sbShortcutCreator.Controls.Add(Me.spnrIconIndex)
-            Me.sbShortcutCreator.Dock = System.Windows.Forms.DockStyle.Bottom
-            Me.sbShortcutCreator.Font = New System.Drawing.Font("Segoe UI", 9.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-            Me.sbShortcutCreator.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.lblMsgShortcutCreator, Me.labelItem3, Me.labelItem2, Me.spinnerColumn, Me.labelItem7})
-            Me.sbShortcutCreator.Location = New System.Drawing.Point(0, 501)
-            Me.sbShortcutCreator.Name = "sbShortcutCreator"
-            Me.sbShortcutCreator.Size = New System.Drawing.Size(769, 29)
-            Me.sbShortcutCreator.Stretch = True
-            Me.sbShortcutCreator.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-            Me.sbShortcutCreator.TabIndex = 65
-            Me.sbShortcutCreator.TabStop = False
+            Me.BarStatus.BarType = DevComponents.DotNetBar.eBarType.StatusBar
+            Me.BarStatus.Controls.Add(Me.nudTotalAllowNumber)
+            Me.BarStatus.Dock = System.Windows.Forms.DockStyle.Bottom
+            Me.BarStatus.Font = New System.Drawing.Font("Segoe UI", 9.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+            Me.BarStatus.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.lbiJumpListName, Me.LIItemNum, Me.LIAllowableNum, Me.ControlContainerItem1, Me.BISave})
+            Me.BarStatus.Location = New System.Drawing.Point(0, 501)
+            Me.BarStatus.Name = "BarStatus"
+            Me.BarStatus.Size = New System.Drawing.Size(769, 29)
+            Me.BarStatus.Stretch = True
+            Me.BarStatus.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+            Me.BarStatus.TabIndex = 65
+            Me.BarStatus.TabStop = False
             '
-            'lblMsgShortcutCreator
+            'lbiJumpListName
             '
-            Me.lblMsgShortcutCreator.Name = "lblMsgShortcutCreator"
-            Me.lblMsgShortcutCreator.Text = "----------------------- ShortcutCreator by Max Muster - " & _
+            Me.lbiJumpListName.Name = "lbiJumpListName"
+            Me.lbiJumpListName.Text = "----------------------- ShortcutCreator by Max Muster - " & _
                 "http://author-site.example -------------------------"
-            Me.lblMsgShortcutCreator.Width = 230
+            Me.lbiJumpListName.Width = 230
             '
-            'labelItem3
+            'LIItemNum
             '
-            Me.labelItem3.BeginGroup = True
-            Me.labelItem3.Name = "labelItem3"
-            Me.labelItem3.Width = 100
+            Me.LIItemNum.BeginGroup = True
+            Me.LIItemNum.Name = "LIItemNum"
+            Me.LIItemNum.Width = 100
             '
-            'labelItem2
+            'LIAllowableNum
             '
-            Me.labelItem2.BeginGroup = True
-            Me.labelItem2.Name = "labelItem2"
-            Me.labelItem2.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.labelItem4})
-            Me.labelItem2.Text = "Set icon:"
-            Me.labelItem2.Tooltip = "Specifies the location of an icon. The file names of icons in the file must not ex" & _
-                "ceed 260 characters."
+            Me.LIAllowableNum.BeginGroup = True
+            Me.LIAllowableNum.Name = "LIAllowableNum"
+            Me.LIAllowableNum.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.labelItem4})
+            Me.LIAllowableNum.Text = "Max allowable number:"
             '
             'labelItem4
             '
             Me.labelItem4.Name = "labelItem4"
             Me.labelItem4.Text = "labelItem4"
             '
-            'spinnerColumn
+            'ControlContainerItem1
             '
-            Me.spinnerColumn.AllowItemResize = False
-            Me.spinnerColumn.Control = Me.spnrIconIndex
-            Me.spinnerColumn.MenuVisibility = DevComponents.DotNetBar.eMenuVisibility.VisibleAlways
-            Me.spinnerColumn.Name = "spinnerColumn"
+            Me.ControlContainerItem1.AllowItemResize = False
+            Me.ControlContainerItem1.Control = Me.nudTotalAllowNumber
+            Me.ControlContainerItem1.MenuVisibility = DevComponents.DotNetBar.eMenuVisibility.VisibleAlways
+            Me.ControlContainerItem1.Name = "ControlContainerItem1"
             '
-            'labelItem7
+            'BISave
             '
-            Me.labelItem7.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.labelItem7.Cursor = System.Windows.Forms.Cursors.Default
-            Me.labelItem7.FontBold = True
-            Me.labelItem7.HotFontBold = True
-            Me.labelItem7.Image = CType(resources.GetObject("labelItem7.Image"), System.Drawing.Image)
-            Me.labelItem7.ItemAlignment = DevComponents.DotNetBar.eItemAlignment.Far
-            Me.labelItem7.Name = "labelItem7"
-            Me.labelItem7.Shape = New DevComponents.DotNetBar.RoundRectangleShapeDescriptor(2)
-            Me.labelItem7.Text = "Icon Index"
+            Me.BISave.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.BISave.Cursor = System.Windows.Forms.Cursors.Default
+            Me.BISave.FontBold = True
+            Me.BISave.HotFontBold = True
+            Me.BISave.Image = CType(resources.GetObject("BISave.Image"), System.Drawing.Image)
+            Me.BISave.ItemAlignment = DevComponents.DotNetBar.eItemAlignment.Far
+            Me.BISave.Name = "BISave"
+            Me.BISave.Shape = New DevComponents.DotNetBar.RoundRectangleShapeDescriptor(2)
+            Me.BISave.Text = "Save"
             '
-            'grpbxSeparator
+            'PanEdit
             '
-            Me.grpbxSeparator.Controls.Add(Me.GroupBox2)
-            Me.grpbxSeparator.Dock = System.Windows.Forms.DockStyle.Bottom
-            Me.grpbxSeparator.Location = New System.Drawing.Point(0, 423)
-            Me.grpbxSeparator.Name = "grpbxSeparator"
-            Me.grpbxSeparator.Size = New System.Drawing.Size(769, 78)
-            Me.grpbxSeparator.TabIndex = 68
+            Me.PanEdit.Controls.Add(Me.GBEdit)
+            Me.PanEdit.Dock = System.Windows.Forms.DockStyle.Bottom
+            Me.PanEdit.Location = New System.Drawing.Point(0, 423)
+            Me.PanEdit.Name = "PanEdit"
+            Me.PanEdit.Size = New System.Drawing.Size(769, 78)
+            Me.PanEdit.TabIndex = 68
             '
-            'lblShortcutToDestination
+            'ButtonItem8
             '
-            Me.lblShortcutToDestination.Name = "lblShortcutToDestination"
-            Me.lblShortcutToDestination.Text = "Shortcut to destination:"
+            Me.ButtonItem8.Name = "ButtonItem8"
+            Me.ButtonItem8.Text = "Shortcut to destination:"
             '
-            'lblIconFile
+            'ButtonItem9
             '
-            Me.lblIconFile.Name = "lblIconFile"
-            Me.lblIconFile.Text = "Icon file:"
+            Me.ButtonItem9.Name = "ButtonItem9"
+            Me.ButtonItem9.Text = "Icon file:"
             '
-            'labelItem9
+            'ButtonItem10
             '
-            Me.labelItem9.Name = "labelItem9"
-            Me.labelItem9.Text = "labelItem9"
+            Me.ButtonItem10.Name = "ButtonItem10"
+            Me.ButtonItem10.Text = "labelItem9"
             '
-            'labelItem10
+            'ButtonItem11
             '
-            Me.labelItem10.Name = "labelItem10"
-            Me.labelItem10.Text = "Icon index:"
+            Me.ButtonItem11.Name = "ButtonItem11"
+            Me.ButtonItem11.Text = "Icon index:"
             '
-            'labelItem8
+            'ButtonItem12
             '
-            Me.labelItem8.Name = "labelItem8"
-            Me.labelItem8.Text = "labelItem8"
+            Me.ButtonItem12.Name = "ButtonItem12"
+            Me.ButtonItem12.Text = "labelItem8"
             '
-            'labelItem12
+            'ButtonItem4
             '
-            Me.labelItem12.Name = "labelItem12"
-            Me.labelItem12.Text = "labelItem9"
+            Me.ButtonItem4.Name = "ButtonItem4"
+            Me.ButtonItem4.Text = "labelItem9"
             '
-            'labelItem11
+            'ButtonItem3
             '
-            Me.labelItem11.Name = "labelItem11"
-            Me.labelItem11.Text = "Icon file:"
+            Me.ButtonItem3.Name = "ButtonItem3"
+            Me.ButtonItem3.Text = "Icon file:"
             '
-            'labelItem14
+            'ButtonItem2
             '
-            Me.labelItem14.Name = "labelItem14"
-            Me.labelItem14.Text = "Shortcut to destination:"
+            Me.ButtonItem2.Name = "ButtonItem2"
+            Me.ButtonItem2.Text = "Shortcut to destination:"
             '
-            'lblIconIndex
+            'ButtonItem5
             '
-            Me.lblIconIndex.Name = "lblIconIndex"
-            Me.lblIconIndex.Text = "Icon index:"
+            Me.ButtonItem5.Name = "ButtonItem5"
+            Me.ButtonItem5.Text = "Icon index:"
             '
-            'labelItem13
+            'ButtonItem6
             '
-            Me.labelItem13.Name = "labelItem13"
-            Me.labelItem13.Text = "labelItem8"
+            Me.ButtonItem6.Name = "ButtonItem6"
+            Me.ButtonItem6.Text = "labelItem8"
             '
-            'spinnerColumn2
+            'ControlContainerItem3
             '
-            Me.spinnerColumn2.AllowItemResize = False
-            Me.spinnerColumn2.MenuVisibility = DevComponents.DotNetBar.eMenuVisibility.VisibleAlways
-            Me.spinnerColumn2.Name = "spinnerColumn2"
+            Me.ControlContainerItem3.AllowItemResize = False
+            Me.ControlContainerItem3.MenuVisibility = DevComponents.DotNetBar.eMenuVisibility.VisibleAlways
+            Me.ControlContainerItem3.Name = "ControlContainerItem3"
             '
             'dotNetBarManager1
             '
@@ -445,10 +442,10 @@ Partial Class frmMain
             '
             'bar1
             '
-            Me.bar1.Controls.Add(Me.picHead)
+            Me.bar1.Controls.Add(Me.picHelp)
             Me.bar1.Dock = System.Windows.Forms.DockStyle.Top
             Me.bar1.Font = New System.Drawing.Font("Segoe UI", 9.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-            Me.bar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.cmbBxChooseIcon, Me.buttonItemBrowseIcon, Me.labelItem1, Me.labelItem5, Me.buttonItem4, Me.buttonItemIECersteller})
+            Me.bar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.cbiAllJumpList, Me.btiCreateAnotherJumpList, Me.btiDeleteJumpList, Me.btiBackup, Me.btiRestore, Me.btiExit})
             Me.bar1.Location = New System.Drawing.Point(0, 0)
             Me.bar1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
             Me.bar1.Name = "bar1"
@@ -458,71 +455,67 @@ Partial Class frmMain
             Me.bar1.TabIndex = 77
             Me.bar1.TabStop = False
             '
-            'picHead
+            'picHelp
             '
-            Me.picHead.BackColor = System.Drawing.Color.Transparent
-            Me.picHead.Image = CType(resources.GetObject("picHead.Image"), System.Drawing.Image)
-            Me.picHead.Location = New System.Drawing.Point(738, 6)
-            Me.picHead.Name = "picHead"
-            Me.picHead.Size = New System.Drawing.Size(24, 24)
-            Me.picHead.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-            Me.picHead.TabIndex = 10001
-            Me.picHead.TabStop = False
+            Me.picHelp.BackColor = System.Drawing.Color.Transparent
+            Me.picHelp.Image = CType(resources.GetObject("picHelp.Image"), System.Drawing.Image)
+            Me.picHelp.Location = New System.Drawing.Point(738, 6)
+            Me.picHelp.Name = "picHelp"
+            Me.picHelp.Size = New System.Drawing.Size(24, 24)
+            Me.picHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+            Me.picHelp.TabIndex = 10001
+            Me.picHelp.TabStop = False
             '
-            'cmbBxChooseIcon
+            'cbiAllJumpList
             '
-            Me.cmbBxChooseIcon.ComboWidth = 180
-            Me.cmbBxChooseIcon.DropDownHeight = 110
-            Me.cmbBxChooseIcon.DropDownWidth = 180
-            Me.cmbBxChooseIcon.ItemHeight = 18
-            Me.cmbBxChooseIcon.Name = "cmbBxChooseIcon"
+            Me.cbiAllJumpList.ComboWidth = 180
+            Me.cbiAllJumpList.DropDownHeight = 110
+            Me.cbiAllJumpList.DropDownWidth = 180
+            Me.cbiAllJumpList.ItemHeight = 18
+            Me.cbiAllJumpList.Name = "cbiAllJumpList"
             '
-            'buttonItemBrowseIcon
+            'btiCreateAnotherJumpList
             '
-            Me.buttonItemBrowseIcon.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemBrowseIcon.Image = CType(resources.GetObject("buttonItemBrowseIcon.Image"), System.Drawing.Image)
-            Me.buttonItemBrowseIcon.ImageFixedSize = New System.Drawing.Size(24, 24)
-            Me.buttonItemBrowseIcon.Name = "buttonItemBrowseIcon"
-            Me.buttonItemBrowseIcon.Text = "choose icon"
-            Me.buttonItemBrowseIcon.Tooltip = "Open file dialog and choose your own icon!"
+            Me.btiCreateAnotherJumpList.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.btiCreateAnotherJumpList.Image = CType(resources.GetObject("btiCreateAnotherJumpList.Image"), System.Drawing.Image)
+            Me.btiCreateAnotherJumpList.ImageFixedSize = New System.Drawing.Size(24, 24)
+            Me.btiCreateAnotherJumpList.Name = "btiCreateAnotherJumpList"
+            Me.btiCreateAnotherJumpList.Text = "Create another jump list"
             '
-            'labelItem1
+            'btiDeleteJumpList
             '
-            Me.labelItem1.AutoExpandOnClick = True
-            Me.labelItem1.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.labelItem1.Image = CType(resources.GetObject("labelItem1.Image"), System.Drawing.Image)
-            Me.labelItem1.ImageFixedSize = New System.Drawing.Size(24, 24)
-            Me.labelItem1.Name = "labelItem1"
-            Me.labelItem1.Text = "  About"
-            Me.labelItem1.Tooltip = "This program is Freeware."
+            Me.btiDeleteJumpList.AutoExpandOnClick = True
+            Me.btiDeleteJumpList.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.btiDeleteJumpList.Image = CType(resources.GetObject("btiDeleteJumpList.Image"), System.Drawing.Image)
+            Me.btiDeleteJumpList.ImageFixedSize = New System.Drawing.Size(24, 24)
+            Me.btiDeleteJumpList.Name = "btiDeleteJumpList"
+            Me.btiDeleteJumpList.Text = "Delete jump list"
             '
-            'labelItem5
+            'btiBackup
             '
-            Me.labelItem5.BeginGroup = True
-            Me.labelItem5.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.labelItem5.Image = CType(resources.GetObject("labelItem5.Image"), System.Drawing.Image)
-            Me.labelItem5.ImageFixedSize = New System.Drawing.Size(24, 24)
-            Me.labelItem5.Name = "labelItem5"
-            Me.labelItem5.Text = "Exit"
-            Me.labelItem5.Tooltip = "Click to exit."
+            Me.btiBackup.BeginGroup = True
+            Me.btiBackup.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.btiBackup.Image = CType(resources.GetObject("btiBackup.Image"), System.Drawing.Image)
+            Me.btiBackup.ImageFixedSize = New System.Drawing.Size(24, 24)
+            Me.btiBackup.Name = "btiBackup"
+            Me.btiBackup.Text = "Backup"
             '
-            'buttonItem4
+            'btiRestore
             '
-            Me.buttonItem4.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItem4.Image = CType(resources.GetObject("buttonItem4.Image"), System.Drawing.Image)
-            Me.buttonItem4.ImageFixedSize = New System.Drawing.Size(24, 24)
-            Me.buttonItem4.Name = "buttonItem4"
-            Me.buttonItem4.Text = "Show build notes"
-            Me.buttonItem4.Tooltip = "Build 1. Feb. 2010"
+            Me.btiRestore.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.btiRestore.Image = CType(resources.GetObject("btiRestore.Image"), System.Drawing.Image)
+            Me.btiRestore.ImageFixedSize = New System.Drawing.Size(24, 24)
+            Me.btiRestore.Name = "btiRestore"
+            Me.btiRestore.Text = "Restore"
             '
-            'buttonItemIECersteller
+            'btiExit
             '
-            Me.buttonItemIECersteller.BeginGroup = True
-            Me.buttonItemIECersteller.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemIECersteller.Image = CType(resources.GetObject("buttonItemIECersteller.Image"), System.Drawing.Image)
-            Me.buttonItemIECersteller.ImageFixedSize = New System.Drawing.Size(24, 24)
-            Me.buttonItemIECersteller.Name = "buttonItemIECersteller"
-            Me.buttonItemIECersteller.Text = "Internet Explorer Cert. (wininet)"
+            Me.btiExit.BeginGroup = True
+            Me.btiExit.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.btiExit.Image = CType(resources.GetObject("btiExit.Image"), System.Drawing.Image)
+            Me.btiExit.ImageFixedSize = New System.Drawing.Size(24, 24)
+            Me.btiExit.Name = "btiExit"
+            Me.btiExit.Text = "Exit"
             '
             'ElementStyle1
             '
@@ -533,261 +526,261 @@ Partial Class frmMain
             '
             'Panel1
             '
-            Me.Panel1.Controls.Add(Me.itemPanel1)
-            Me.Panel1.Controls.Add(Me.Tree)
+            Me.Panel1.Controls.Add(Me.itpCommand)
+            Me.Panel1.Controls.Add(Me.AdvTree1)
             Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
             Me.Panel1.Location = New System.Drawing.Point(0, 33)
             Me.Panel1.Name = "Panel1"
             Me.Panel1.Size = New System.Drawing.Size(769, 390)
             Me.Panel1.TabIndex = 78
             '
-            'itemPanel1
+            'itpCommand
             '
-            Me.itemPanel1.BackgroundStyle.Class = "QATItemPanelClass"
-            Me.itemPanel1.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-            Me.itemPanel1.ContainerControlProcessDialogKey = True
-            Me.itemPanel1.Cursor = System.Windows.Forms.Cursors.Default
-            Me.itemPanel1.Dock = System.Windows.Forms.DockStyle.Fill
-            Me.itemPanel1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.buttonItemVlcPlayerFiles, Me.buttonItemVlcPlayer, Me.buttonItemMPlayerClassic, Me.buttonItemOpenFile, Me.buttonItemOpenProgramm, Me.buttonItemWindowsFolder, Me.buttonItemExecuteCommand, Me.buttonItemOpenFolder, Me.buttonItemRunPrg, Me.buttonItemOpenFileWithStartProg, Me.buttonItemOpenFolderWithDefaultProg, Me.buttonItemOpenApplications, Me.buttonItemIntegrateMCL})
-            Me.itemPanel1.ItemSpacing = 3
-            Me.itemPanel1.LayoutOrientation = DevComponents.DotNetBar.eOrientation.Vertical
-            Me.itemPanel1.Location = New System.Drawing.Point(567, 0)
-            Me.itemPanel1.Name = "itemPanel1"
-            Me.itemPanel1.Size = New System.Drawing.Size(202, 390)
-            Me.itemPanel1.TabIndex = 67
+            Me.itpCommand.BackgroundStyle.Class = "QATItemPanelClass"
+            Me.itpCommand.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+            Me.itpCommand.ContainerControlProcessDialogKey = True
+            Me.itpCommand.Cursor = System.Windows.Forms.Cursors.Default
+            Me.itpCommand.Dock = System.Windows.Forms.DockStyle.Fill
+            Me.itpCommand.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.biAddGroup, Me.biAddFile, Me.biAddFolder, Me.biAddURL, Me.biAddStartMenu, Me.biAddSysFolder, Me.biAddSystemCommand, Me.biAddLibraryFolder, Me.biAddCommonCommand, Me.biUp, Me.biDown, Me.biRemove, Me.biRemoveAll})
+            Me.itpCommand.ItemSpacing = 3
+            Me.itpCommand.LayoutOrientation = DevComponents.DotNetBar.eOrientation.Vertical
+            Me.itpCommand.Location = New System.Drawing.Point(567, 0)
+            Me.itpCommand.Name = "itpCommand"
+            Me.itpCommand.Size = New System.Drawing.Size(202, 390)
+            Me.itpCommand.TabIndex = 67
             '
-            'buttonItemVlcPlayerFiles
+            'biAddGroup
             '
-            Me.buttonItemVlcPlayerFiles.BeginGroup = True
-            Me.buttonItemVlcPlayerFiles.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemVlcPlayerFiles.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemVlcPlayerFiles.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemVlcPlayerFiles.HotFontUnderline = True
-            Me.buttonItemVlcPlayerFiles.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemVlcPlayerFiles.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemVlcPlayerFiles.Image = CType(resources.GetObject("buttonItemVlcPlayerFiles.Image"), System.Drawing.Image)
-            Me.buttonItemVlcPlayerFiles.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemVlcPlayerFiles.Name = "buttonItemVlcPlayerFiles"
-            Me.buttonItemVlcPlayerFiles.Text = "VLC-Player Files"
+            Me.biAddGroup.BeginGroup = True
+            Me.biAddGroup.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biAddGroup.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biAddGroup.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biAddGroup.HotFontUnderline = True
+            Me.biAddGroup.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biAddGroup.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biAddGroup.Image = CType(resources.GetObject("biAddGroup.Image"), System.Drawing.Image)
+            Me.biAddGroup.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biAddGroup.Name = "biAddGroup"
+            Me.biAddGroup.Text = "Add Group"
             '
-            'buttonItemVlcPlayer
+            'biAddFile
             '
-            Me.buttonItemVlcPlayer.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemVlcPlayer.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemVlcPlayer.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemVlcPlayer.HotFontUnderline = True
-            Me.buttonItemVlcPlayer.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemVlcPlayer.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemVlcPlayer.Image = CType(resources.GetObject("buttonItemVlcPlayer.Image"), System.Drawing.Image)
-            Me.buttonItemVlcPlayer.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemVlcPlayer.Name = "buttonItemVlcPlayer"
-            Me.buttonItemVlcPlayer.Text = "VLC-Player"
+            Me.biAddFile.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biAddFile.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biAddFile.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biAddFile.HotFontUnderline = True
+            Me.biAddFile.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biAddFile.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biAddFile.Image = CType(resources.GetObject("biAddFile.Image"), System.Drawing.Image)
+            Me.biAddFile.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biAddFile.Name = "biAddFile"
+            Me.biAddFile.Text = "Add File"
             '
-            'buttonItemMPlayerClassic
+            'biAddFolder
             '
-            Me.buttonItemMPlayerClassic.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemMPlayerClassic.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemMPlayerClassic.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemMPlayerClassic.HotFontUnderline = True
-            Me.buttonItemMPlayerClassic.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemMPlayerClassic.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemMPlayerClassic.Image = CType(resources.GetObject("buttonItemMPlayerClassic.Image"), System.Drawing.Image)
-            Me.buttonItemMPlayerClassic.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemMPlayerClassic.Name = "buttonItemMPlayerClassic"
-            Me.buttonItemMPlayerClassic.Text = "MPlayerClassic"
+            Me.biAddFolder.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biAddFolder.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biAddFolder.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biAddFolder.HotFontUnderline = True
+            Me.biAddFolder.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biAddFolder.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biAddFolder.Image = CType(resources.GetObject("biAddFolder.Image"), System.Drawing.Image)
+            Me.biAddFolder.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biAddFolder.Name = "biAddFolder"
+            Me.biAddFolder.Text = "Add Folder"
             '
-            'buttonItemOpenFile
+            'biAddURL
             '
-            Me.buttonItemOpenFile.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemOpenFile.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemOpenFile.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemOpenFile.HotFontUnderline = True
-            Me.buttonItemOpenFile.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemOpenFile.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemOpenFile.Image = CType(resources.GetObject("buttonItemOpenFile.Image"), System.Drawing.Image)
-            Me.buttonItemOpenFile.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemOpenFile.Name = "buttonItemOpenFile"
-            Me.buttonItemOpenFile.Text = "Open File"
+            Me.biAddURL.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biAddURL.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biAddURL.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biAddURL.HotFontUnderline = True
+            Me.biAddURL.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biAddURL.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biAddURL.Image = CType(resources.GetObject("biAddURL.Image"), System.Drawing.Image)
+            Me.biAddURL.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biAddURL.Name = "biAddURL"
+            Me.biAddURL.Text = "Add URL"
             '
-            'buttonItemOpenProgramm
+            'biAddStartMenu
             '
-            Me.buttonItemOpenProgramm.BeginGroup = True
-            Me.buttonItemOpenProgramm.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemOpenProgramm.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemOpenProgramm.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemOpenProgramm.HotFontUnderline = True
-            Me.buttonItemOpenProgramm.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemOpenProgramm.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemOpenProgramm.Image = CType(resources.GetObject("buttonItemOpenProgramm.Image"), System.Drawing.Image)
-            Me.buttonItemOpenProgramm.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemOpenProgramm.Name = "buttonItemOpenProgramm"
-            Me.buttonItemOpenProgramm.Text = "Open Program"
+            Me.biAddStartMenu.BeginGroup = True
+            Me.biAddStartMenu.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biAddStartMenu.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biAddStartMenu.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biAddStartMenu.HotFontUnderline = True
+            Me.biAddStartMenu.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biAddStartMenu.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biAddStartMenu.Image = CType(resources.GetObject("biAddStartMenu.Image"), System.Drawing.Image)
+            Me.biAddStartMenu.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biAddStartMenu.Name = "biAddStartMenu"
+            Me.biAddStartMenu.Text = "Add Start Menu item"
             '
-            'buttonItemWindowsFolder
+            'biAddSysFolder
             '
-            Me.buttonItemWindowsFolder.AutoExpandOnClick = True
-            Me.buttonItemWindowsFolder.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemWindowsFolder.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemWindowsFolder.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemWindowsFolder.HotFontUnderline = True
-            Me.buttonItemWindowsFolder.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemWindowsFolder.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemWindowsFolder.Image = CType(resources.GetObject("buttonItemWindowsFolder.Image"), System.Drawing.Image)
-            Me.buttonItemWindowsFolder.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemWindowsFolder.Name = "buttonItemWindowsFolder"
-            Me.buttonItemWindowsFolder.Text = "GUIDs commands"
+            Me.biAddSysFolder.AutoExpandOnClick = True
+            Me.biAddSysFolder.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biAddSysFolder.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biAddSysFolder.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biAddSysFolder.HotFontUnderline = True
+            Me.biAddSysFolder.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biAddSysFolder.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biAddSysFolder.Image = CType(resources.GetObject("biAddSysFolder.Image"), System.Drawing.Image)
+            Me.biAddSysFolder.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biAddSysFolder.Name = "biAddSysFolder"
+            Me.biAddSysFolder.Text = "Add System Folder"
             '
-            'buttonItemExecuteCommand
+            'biAddSystemCommand
             '
-            Me.buttonItemExecuteCommand.AutoExpandOnClick = True
-            Me.buttonItemExecuteCommand.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemExecuteCommand.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemExecuteCommand.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemExecuteCommand.HotFontUnderline = True
-            Me.buttonItemExecuteCommand.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemExecuteCommand.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemExecuteCommand.Image = CType(resources.GetObject("buttonItemExecuteCommand.Image"), System.Drawing.Image)
-            Me.buttonItemExecuteCommand.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemExecuteCommand.Name = "buttonItemExecuteCommand"
-            Me.buttonItemExecuteCommand.Text = "Execute command"
+            Me.biAddSystemCommand.AutoExpandOnClick = True
+            Me.biAddSystemCommand.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biAddSystemCommand.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biAddSystemCommand.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biAddSystemCommand.HotFontUnderline = True
+            Me.biAddSystemCommand.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biAddSystemCommand.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biAddSystemCommand.Image = CType(resources.GetObject("biAddSystemCommand.Image"), System.Drawing.Image)
+            Me.biAddSystemCommand.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biAddSystemCommand.Name = "biAddSystemCommand"
+            Me.biAddSystemCommand.Text = "Add System Command"
             '
-            'buttonItemOpenFolder
+            'biAddLibraryFolder
             '
-            Me.buttonItemOpenFolder.AutoExpandOnClick = True
-            Me.buttonItemOpenFolder.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemOpenFolder.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemOpenFolder.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemOpenFolder.HotFontUnderline = True
-            Me.buttonItemOpenFolder.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemOpenFolder.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemOpenFolder.Image = CType(resources.GetObject("buttonItemOpenFolder.Image"), System.Drawing.Image)
-            Me.buttonItemOpenFolder.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemOpenFolder.Name = "buttonItemOpenFolder"
-            Me.buttonItemOpenFolder.Text = "Open Folder objects"
+            Me.biAddLibraryFolder.AutoExpandOnClick = True
+            Me.biAddLibraryFolder.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biAddLibraryFolder.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biAddLibraryFolder.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biAddLibraryFolder.HotFontUnderline = True
+            Me.biAddLibraryFolder.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biAddLibraryFolder.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biAddLibraryFolder.Image = CType(resources.GetObject("biAddLibraryFolder.Image"), System.Drawing.Image)
+            Me.biAddLibraryFolder.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biAddLibraryFolder.Name = "biAddLibraryFolder"
+            Me.biAddLibraryFolder.Text = "Add Library Folder"
             '
-            'buttonItemRunPrg
+            'biAddCommonCommand
             '
-            Me.buttonItemRunPrg.AutoExpandOnClick = True
-            Me.buttonItemRunPrg.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemRunPrg.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemRunPrg.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemRunPrg.HotFontUnderline = True
-            Me.buttonItemRunPrg.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemRunPrg.Image = CType(resources.GetObject("buttonItemRunPrg.Image"), System.Drawing.Image)
-            Me.buttonItemRunPrg.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemRunPrg.Name = "buttonItemRunPrg"
-            Me.buttonItemRunPrg.SplitButton = True
-            Me.buttonItemRunPrg.Text = "Open app."
+            Me.biAddCommonCommand.AutoExpandOnClick = True
+            Me.biAddCommonCommand.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biAddCommonCommand.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biAddCommonCommand.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biAddCommonCommand.HotFontUnderline = True
+            Me.biAddCommonCommand.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biAddCommonCommand.Image = CType(resources.GetObject("biAddCommonCommand.Image"), System.Drawing.Image)
+            Me.biAddCommonCommand.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biAddCommonCommand.Name = "biAddCommonCommand"
+            Me.biAddCommonCommand.SplitButton = True
+            Me.biAddCommonCommand.Text = "Add Common Command"
             '
-            'buttonItemOpenFileWithStartProg
+            'biUp
             '
-            Me.buttonItemOpenFileWithStartProg.BeginGroup = True
-            Me.buttonItemOpenFileWithStartProg.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemOpenFileWithStartProg.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemOpenFileWithStartProg.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemOpenFileWithStartProg.HotFontUnderline = True
-            Me.buttonItemOpenFileWithStartProg.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemOpenFileWithStartProg.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemOpenFileWithStartProg.Image = CType(resources.GetObject("buttonItemOpenFileWithStartProg.Image"), System.Drawing.Image)
-            Me.buttonItemOpenFileWithStartProg.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemOpenFileWithStartProg.Name = "buttonItemOpenFileWithStartProg"
-            Me.buttonItemOpenFileWithStartProg.Text = "File or Folder with app."
+            Me.biUp.BeginGroup = True
+            Me.biUp.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biUp.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biUp.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biUp.HotFontUnderline = True
+            Me.biUp.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biUp.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biUp.Image = CType(resources.GetObject("biUp.Image"), System.Drawing.Image)
+            Me.biUp.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biUp.Name = "biUp"
+            Me.biUp.Text = "Up"
             '
-            'buttonItemOpenFolderWithDefaultProg
+            'biDown
             '
-            Me.buttonItemOpenFolderWithDefaultProg.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemOpenFolderWithDefaultProg.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemOpenFolderWithDefaultProg.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemOpenFolderWithDefaultProg.HotFontUnderline = True
-            Me.buttonItemOpenFolderWithDefaultProg.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemOpenFolderWithDefaultProg.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemOpenFolderWithDefaultProg.Image = CType(resources.GetObject("buttonItemOpenFolderWithDefaultProg.Image"), System.Drawing.Image)
-            Me.buttonItemOpenFolderWithDefaultProg.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemOpenFolderWithDefaultProg.Name = "buttonItemOpenFolderWithDefaultProg"
-            Me.buttonItemOpenFolderWithDefaultProg.Text = "Open Folder (Explorer) with def. app."
+            Me.biDown.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biDown.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biDown.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biDown.HotFontUnderline = True
+            Me.biDown.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biDown.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biDown.Image = CType(resources.GetObject("biDown.Image"), System.Drawing.Image)
+            Me.biDown.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biDown.Name = "biDown"
+            Me.biDown.Text = "Down"
             '
-            'buttonItemOpenApplications
+            'biRemove
             '
-            Me.buttonItemOpenApplications.BeginGroup = True
-            Me.buttonItemOpenApplications.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemOpenApplications.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemOpenApplications.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemOpenApplications.HotFontUnderline = True
-            Me.buttonItemOpenApplications.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemOpenApplications.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemOpenApplications.Image = CType(resources.GetObject("buttonItemOpenApplications.Image"), System.Drawing.Image)
-            Me.buttonItemOpenApplications.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemOpenApplications.Name = "buttonItemOpenApplications"
-            Me.buttonItemOpenApplications.Text = "Options"
+            Me.biRemove.BeginGroup = True
+            Me.biRemove.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biRemove.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biRemove.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biRemove.HotFontUnderline = True
+            Me.biRemove.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biRemove.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biRemove.Image = CType(resources.GetObject("biRemove.Image"), System.Drawing.Image)
+            Me.biRemove.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biRemove.Name = "biRemove"
+            Me.biRemove.Text = "Remove"
             '
-            'buttonItemIntegrateMCL
+            'biRemoveAll
             '
-            Me.buttonItemIntegrateMCL.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-            Me.buttonItemIntegrateMCL.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.buttonItemIntegrateMCL.ForeColor = System.Drawing.SystemColors.Highlight
-            Me.buttonItemIntegrateMCL.HotFontUnderline = True
-            Me.buttonItemIntegrateMCL.HotForeColor = System.Drawing.SystemColors.HotTrack
-            Me.buttonItemIntegrateMCL.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
-            Me.buttonItemIntegrateMCL.Image = CType(resources.GetObject("buttonItemIntegrateMCL.Image"), System.Drawing.Image)
-            Me.buttonItemIntegrateMCL.ImageFixedSize = New System.Drawing.Size(16, 16)
-            Me.buttonItemIntegrateMCL.Name = "buttonItemIntegrateMCL"
-            Me.buttonItemIntegrateMCL.Text = "Merge with other Software..."
+            Me.biRemoveAll.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+            Me.biRemoveAll.Cursor = System.Windows.Forms.Cursors.Hand
+            Me.biRemoveAll.ForeColor = System.Drawing.SystemColors.Highlight
+            Me.biRemoveAll.HotFontUnderline = True
+            Me.biRemoveAll.HotForeColor = System.Drawing.SystemColors.HotTrack
+            Me.biRemoveAll.HotTrackingStyle = DevComponents.DotNetBar.eHotTrackingStyle.Color
+            Me.biRemoveAll.Image = CType(resources.GetObject("biRemoveAll.Image"), System.Drawing.Image)
+            Me.biRemoveAll.ImageFixedSize = New System.Drawing.Size(16, 16)
+            Me.biRemoveAll.Name = "biRemoveAll"
+            Me.biRemoveAll.Text = "Remove All"
             '
-            'Tree
+            'AdvTree1
             '
-            Me.Tree.AccessibleRole = System.Windows.Forms.AccessibleRole.Outline
-            Me.Tree.AllowDrop = True
-            Me.Tree.BackColor = System.Drawing.SystemColors.Window
+            Me.AdvTree1.AccessibleRole = System.Windows.Forms.AccessibleRole.Outline
+            Me.AdvTree1.AllowDrop = True
+            Me.AdvTree1.BackColor = System.Drawing.SystemColors.Window
             '
             '
             '
-            Me.Tree.BackgroundStyle.Class = "TreeBorderKey"
-            Me.Tree.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-            Me.Tree.Columns.Add(Me.colTitle)
-            Me.Tree.Columns.Add(Me.colInfo)
-            Me.Tree.Columns.Add(Me.colIconFile)
-            Me.Tree.Columns.Add(Me.colDestination)
-            Me.Tree.Columns.Add(Me.colIconIndex)
-            Me.Tree.Dock = System.Windows.Forms.DockStyle.Left
-            Me.Tree.Location = New System.Drawing.Point(0, 0)
-            Me.Tree.Name = "Tree"
-            Me.Tree.NodesConnector = Me.nodeConnector1
-            Me.Tree.NodeSpacing = 5
-            Me.Tree.NodeStyle = Me.elementStyle2
-            Me.Tree.PathSeparator = ";"
-            Me.Tree.Size = New System.Drawing.Size(567, 390)
-            Me.Tree.Styles.Add(Me.elementStyle2)
-            Me.Tree.TabIndex = 66
+            Me.AdvTree1.BackgroundStyle.Class = "TreeBorderKey"
+            Me.AdvTree1.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+            Me.AdvTree1.Columns.Add(Me.CHTitle)
+            Me.AdvTree1.Columns.Add(Me.CHPath)
+            Me.AdvTree1.Columns.Add(Me.CHParameter)
+            Me.AdvTree1.Columns.Add(Me.CHIconLocation)
+            Me.AdvTree1.Columns.Add(Me.CHIconIndex)
+            Me.AdvTree1.Dock = System.Windows.Forms.DockStyle.Left
+            Me.AdvTree1.Location = New System.Drawing.Point(0, 0)
+            Me.AdvTree1.Name = "AdvTree1"
+            Me.AdvTree1.NodesConnector = Me.nodeConnector1
+            Me.AdvTree1.NodeSpacing = 5
+            Me.AdvTree1.NodeStyle = Me.elementStyle2
+            Me.AdvTree1.PathSeparator = ";"
+            Me.AdvTree1.Size = New System.Drawing.Size(567, 390)
+            Me.AdvTree1.Styles.Add(Me.elementStyle2)
+            Me.AdvTree1.TabIndex = 66
             '
-            'colTitle
+            'CHTitle
             '
-            Me.colTitle.Name = "colTitle"
-            Me.colTitle.Text = "Title:"
-            Me.colTitle.Width.Absolute = 150
+            Me.CHTitle.Name = "CHTitle"
+            Me.CHTitle.Text = "Title:"
+            Me.CHTitle.Width.Absolute = 150
             '
-            'colInfo
+            'CHPath
             '
-            Me.colInfo.Name = "colInfo"
-            Me.colInfo.Text = "Path:"
-            Me.colInfo.Width.Absolute = 300
+            Me.CHPath.Name = "CHPath"
+            Me.CHPath.Text = "Path:"
+            Me.CHPath.Width.Absolute = 300
             '
-            'colIconFile
+            'CHParameter
             '
-            Me.colIconFile.Name = "colIconFile"
-            Me.colIconFile.Text = "Shortcut to"
-            Me.colIconFile.Width.Absolute = 70
+            Me.CHParameter.Name = "CHParameter"
+            Me.CHParameter.Text = "Parameter"
+            Me.CHParameter.Width.Absolute = 70
             '
-            'colDestination
+            'CHIconLocation
             '
-            Me.colDestination.Name = "colDestination"
-            Me.colDestination.Text = "destination"
-            Me.colDestination.Width.Absolute = 150
+            Me.CHIconLocation.Name = "CHIconLocation"
+            Me.CHIconLocation.Text = "Icon location"
+            Me.CHIconLocation.Width.Absolute = 150
             '
-            'colIconIndex
+            'CHIconIndex
             '
-            Me.colIconIndex.Name = "colIconIndex"
-            Me.colIconIndex.Text = "icon index"
-            Me.colIconIndex.Width.Absolute = 150
+            Me.CHIconIndex.Name = "CHIconIndex"
+            Me.CHIconIndex.Text = "icon index"
+            Me.CHIconIndex.Width.Absolute = 150
             '
             'nodeConnector1
             '
@@ -800,11 +793,11 @@ Partial Class frmMain
             Me.elementStyle2.Name = "elementStyle2"
             Me.elementStyle2.TextColor = System.Drawing.SystemColors.ControlText
             '
-            'colShortcut
+            'ColumnHeader2
             '
-            Me.colShortcut.Name = "colShortcut"
-            Me.colShortcut.Text = "Path:"
-            Me.colShortcut.Width.Absolute = 330
+            Me.ColumnHeader2.Name = "ColumnHeader2"
+            Me.ColumnHeader2.Text = "Path:"
+            Me.ColumnHeader2.Width.Absolute = 330
             '
             'frmMain
             '
@@ -814,8 +807,8 @@ Partial Class frmMain
             Me.ClientSize = New System.Drawing.Size(769, 530)
             Me.Controls.Add(Me.Panel1)
             Me.Controls.Add(Me.bar1)
-            Me.Controls.Add(Me.grpbxSeparator)
-            Me.Controls.Add(Me.sbShortcutCreator)
+            Me.Controls.Add(Me.PanEdit)
+            Me.Controls.Add(Me.BarStatus)
             Me.Controls.Add(Me.dockSite5)
             Me.Controls.Add(Me.dockSite4)
             Me.Controls.Add(Me.dockSite2)
@@ -831,17 +824,17 @@ Partial Class frmMain
             Me.MaximizeBox = False
             Me.Name = "frmMain"
             Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-            Me.GroupBox2.ResumeLayout(False)
-            Me.GroupBox2.PerformLayout()
-            CType(Me.spnrIconIndex, System.ComponentModel.ISupportInitialize).EndInit()
-            CType(Me.sbShortcutCreator, System.ComponentModel.ISupportInitialize).EndInit()
-            Me.sbShortcutCreator.ResumeLayout(False)
-            Me.grpbxSeparator.ResumeLayout(False)
+            Me.GBEdit.ResumeLayout(False)
+            Me.GBEdit.PerformLayout()
+            CType(Me.nudTotalAllowNumber, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.BarStatus, System.ComponentModel.ISupportInitialize).EndInit()
+            Me.BarStatus.ResumeLayout(False)
+            Me.PanEdit.ResumeLayout(False)
             CType(Me.bar1, System.ComponentModel.ISupportInitialize).EndInit()
             Me.bar1.ResumeLayout(False)
-            CType(Me.picHead, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.picHelp, System.ComponentModel.ISupportInitialize).EndInit()
             Me.Panel1.ResumeLayout(False)
-            CType(Me.Tree, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.AdvTree1, System.ComponentModel.ISupportInitialize).EndInit()
             Me.ResumeLayout(False)
 
         End Sub

@@ -147,4 +147,8 @@ Partial Public Class frmMain
             MyBase.Dispose(disposing)
         End Try
     End Sub
+
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.Text = "Jump List Quick Launcher " & VersionNum
+    End Sub
 End Class
