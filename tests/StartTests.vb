@@ -14,6 +14,7 @@ Public Class StartTests
             Assert.Same(form.GBEdit, field.Parent)
         Next
         Assert.Same(form.BarStatus, form.nudTotalAllowNumber.Parent)
+        Assert.Equal("Default", form.lbiJumpListName.Text)
     End Sub
 
 End Class
