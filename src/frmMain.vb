@@ -234,10 +234,10 @@ Partial Public Class frmMain
         If Not IsCreateNew Then
             For Each element In list.Elements()
                 Dim node As Node = ToNode(element)
-                AdvTree1.Nodes.Add(node)
                 For Each child In element.<Item>
                     node.Nodes.Add(ToNode(child))
                 Next
+                AdvTree1.Nodes.Add(node)
             Next
         End If
         ShowItemCount()
