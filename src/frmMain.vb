@@ -95,9 +95,9 @@ Partial Public Class frmMain
     ''' These initializers run before the body of Sub New, and so before InitializeComponent. Any
     ''' exception from extracting an icon stops the form from being created.
     ''' </summary>
-    Dim IconLoc12159 As Bitmap = MyClsIcon.ExtractIconsByDPI(System.Environment.SystemDirectory & "\shell32.dll", 0).ToBitmap()
-    Dim IconLoc5536 As Bitmap = MyClsIcon.ExtractIconsByDPI(System.Environment.SystemDirectory & "\shell32.dll", 3).ToBitmap()
-    Dim IconLoc2 As Bitmap = MyClsIcon.ExtractIconsByDPI(System.Environment.SystemDirectory & "\shell32.dll", 110).ToBitmap()
+    Dim DefaultItemIcon As Bitmap = MyClsIcon.ExtractIconsByDPI(System.Environment.SystemDirectory & "\shell32.dll", 0).ToBitmap()
+    Dim GroupIcon As Bitmap = MyClsIcon.ExtractIconsByDPI(System.Environment.SystemDirectory & "\shell32.dll", 3).ToBitmap()
+    Dim GroupButtonIcon As Bitmap = MyClsIcon.ExtractIconsByDPI(System.Environment.SystemDirectory & "\shell32.dll", 110).ToBitmap()
     ''' <summary>
     ''' The shortcut name comes from the executable's own name. For example, App.exe in the startup
     ''' folder gives "App-Jump_List_Quick_Launcher.lnk" in that same folder. Renaming the executable
@@ -268,7 +268,7 @@ Partial Public Class frmMain
         For Each cellText In New String() {path, parameter, iconLocation, iconIndex}
             node.Cells.Add(New Cell(cellText))
         Next
-        node.Image = If(iconLocation = "", IconLoc12159, MyClsIcon.ExtractIconsByDPI(iconLocation, iconIndex).ToBitmap())
+        node.Image = If(iconLocation = "", DefaultItemIcon, MyClsIcon.ExtractIconsByDPI(iconLocation, iconIndex).ToBitmap())
         Return node
     End Function
 
@@ -278,7 +278,7 @@ Partial Public Class frmMain
     Private Function NewGroup(ByVal title As String) As Node
         Dim group As Node = NewNode(title, "", "", "", "")
         group.Tag = "Group"
-        group.Image = IconLoc5536
+        group.Image = GroupIcon
         Return group
     End Function
 
@@ -391,7 +391,7 @@ Partial Public Class frmMain
         txbTitle.Text = e.Node.Text
         txbPath.Text = e.Node.Cells(1).Text
         txbParameter.Text = e.Node.Cells(2).Text
-        btnChangeIcon.Image = If(e.Node.Tag Is Nothing, e.Node.Image, IconLoc2)
+        btnChangeIcon.Image = If(e.Node.Tag Is Nothing, e.Node.Image, GroupButtonIcon)
         selectedNode = e.Node
     End Sub
 
