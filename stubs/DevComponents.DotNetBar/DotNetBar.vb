@@ -139,8 +139,7 @@ Namespace DotNetBar
         Private Sub ShowSubItems(ByVal button As Button)
             Dim menu As New ContextMenuStrip
             For Each item In SubItems
-                Dim subItem = item
-                menu.Items.Add(subItem.Text, Nothing, Sub() subItem.RaiseClick())
+                menu.Items.Add(item.Text, Nothing, Sub() item.RaiseClick())
             Next
             menu.Show(button, 0, button.Height)
         End Sub
